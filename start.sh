@@ -2,7 +2,7 @@
 # Builds and starts the rotator control program against the controller stand-in:
 #   ./start.sh [start position of the stand-in, in rotator units]
 # The program runs in run/ (its settings files live there); the stand-in's log goes to standard
-# output. Without a DISPLAY it runs under Xvfb on :99.
+# output. Without a DISPLAY it runs under Xvfb (:99, or the next free display).
 set -e
 cd "$(dirname "$0")"
 ROOT=$PWD
@@ -23,10 +23,13 @@ if [ ! -f RotatorINI.text ]; then
 fi
 sed -i "1s#.*#$PWD/ttyRotator#" RotatorINI.text
 if [ -z "${DISPLAY:-}" ]; then
-  Xvfb :99 -screen 0 1280x1024x24 &
+  N=99
+  while [ -e /tmp/.X$N-lock ]; do N=$((N + 1)); done
+  Xvfb :$N -screen 0 1280x1024x24 -nolisten tcp &
   PIDS+=($!)
-  export DISPLAY=:99
-  sleep 1
+  export DISPLAY=:$N
+  while [ ! -e /tmp/.X11-unix/X$N ]; do sleep 0.1; done
+  echo "running on Xvfb display :$N"
 fi
 export LD_PRELOAD="$ROOT/stubs/ptyserial/libptyserial.so"
 mono "$ROOT/stubs/RotatorController/bin/Debug/net48/RotatorController.exe" "$PWD/ttyController" "${1:-0}" &

@@ -9,8 +9,9 @@ Module DXSData
     Dim Spare As String
 
     Public Sub RetrieveINI()
+        Dim tmpFile As System.IO.StreamReader = Nothing
         Try
-            Dim tmpFile As New System.IO.StreamReader(DirINI + "\RotatorINI.text")
+            tmpFile = New System.IO.StreamReader(DirINI + "\RotatorINI.text")
 
             ' With Option Strict Off, each line is converted to the type of the variable it is
             ' assigned to. A line that cannot be converted throws and sends the whole load to the
@@ -60,6 +61,8 @@ Module DXSData
             tmpFile.Close()
 
         Catch ex As Exception
+            ' A bad value leaves the file open; it is closed so that the defaults can be written.
+            If tmpFile IsNot Nothing Then tmpFile.Close()
             MessageBox.Show("Cannot find INI File. Loading default Settings!")
             DefaultINI()
         End Try
@@ -282,8 +285,9 @@ Module DXSData
     ''' Unlike RetrieveDXButton, a successful load here does not write the file back.
     ''' </summary>
     Public Sub RetrieveRelayButton()
+        Dim tmpFile As System.IO.StreamReader = Nothing
         Try
-            Dim tmpFile As New System.IO.StreamReader(DirINI + "\RelayButton.text")
+            tmpFile = New System.IO.StreamReader(DirINI + "\RelayButton.text")
 
             SW1 = tmpFile.ReadLine
             SW2 = tmpFile.ReadLine
@@ -301,6 +305,7 @@ Module DXSData
             tmpFile.Close()
 
         Catch ex As Exception
+            If tmpFile IsNot Nothing Then tmpFile.Close()
             MessageBox.Show("Cannot find Relay Button File. Loading default Settings!")
             DefaultRelayButton()
             Return
