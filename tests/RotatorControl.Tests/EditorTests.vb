@@ -4,12 +4,6 @@
 <Collection("UI")>
 Public Class EditorTests
 
-    Private Shared ReadOnly Property Main As frmMain
-        Get
-            Return My.MyProject.Forms.frmMain
-        End Get
-    End Property
-
     <Fact>
     Public Sub DXButtonEditorClosingRelabelsTheMainWindowAndSaves()
         StartMain()

@@ -40,6 +40,12 @@ Friend Module Harness
         Ready.WaitOne()
     End Sub
 
+    ReadOnly Property Main As frmMain
+        Get
+            Return My.MyProject.Forms.frmMain
+        End Get
+    End Property
+
     Sub StopUI()
         If Marshal Is Nothing Then Return
         CloseAll()
@@ -149,7 +155,7 @@ Friend Module Harness
                  DefaultDXButton()
                  DefaultRelayButton()
              End Sub)
-        Return Answering(Sub() My.MyProject.Forms.frmMain.Show())
+        Return Answering(Sub() Main.Show())
     End Function
 
     Function Setting(File As String, Line As Integer) As String

@@ -11,7 +11,7 @@ Public Class PresetCalcTests
         FlagCW = False : FlagCCW = False
         Return OnUI(Function()
                         My.MyProject.Forms.PresetHaeding.PresetCalc()
-                        Return My.MyProject.Forms.frmMain.txtPresetBase0V.Text
+                        Return Main.txtPresetBase0V.Text
                     End Function)
     End Function
 
@@ -41,7 +41,7 @@ Public Class PresetCalcTests
         ScaleFactor = 2
         OffsetCW = 3
         OffsetCCW = 5
-        Dim Out As Func(Of String) = Function() My.MyProject.Forms.frmMain.txtPresetOut.Text
+        Dim Out As Func(Of String) = Function() Main.txtPresetOut.Text
 
         RawPotiData = 0
         Calculate("North", "100")
@@ -101,7 +101,6 @@ Public Class SettingsFileTests
             {"A1", "A2", "A3", "A4", "A5", "A6", "11", "12", "13", "14", "15", "16", "21", "22", "23", "24", "25", "26"})
         IO.File.WriteAllLines(IO.Path.Combine(Folder, "RelayButton.text"),
             {"R1", "R2", "R3", "R4", "R5", "R6", "R7", "R8", "6", "1", "True"})
-        Dim Main As frmMain = OnUI(Function() My.MyProject.Forms.frmMain)
         Assert.Empty(Answering(Sub()
                                    RetrieveDXButton()
                                    RetrieveRelayButton()
@@ -131,13 +130,17 @@ End Class
 <Collection("UI")>
 Public Class SetUpTests
 
+    Private Shared Function OpenSetUp() As frmSetUp
+        StartMain()
+        Return OnUI(Function()
+                        Main.mnuRotatorSetUp.PerformClick()
+                        Return My.MyProject.Forms.frmSetUp
+                    End Function)
+    End Function
+
     <Fact>
     Public Sub OutOfRangeEntryStopsTheSaveAndResetsItsBox()
-        StartMain()
-        Dim SetUp As frmSetUp = OnUI(Function()
-                                         My.MyProject.Forms.frmMain.mnuRotatorSetUp.PerformClick()
-                                         Return My.MyProject.Forms.frmSetUp
-                                     End Function)
+        Dim SetUp As frmSetUp = OpenSetUp()
         OnUI(Sub() SetUp.txtRunSpeed.Text = "120")
         Assert.Equal({"Run Speed must be between 50% and 100% !"}, Answering(Sub() SetUp.btnClose.PerformClick()))
         Assert.Equal("50", OnUI(Function() SetUp.txtRunSpeed.Text))
@@ -147,11 +150,7 @@ Public Class SetUpTests
 
     <Fact>
     Public Sub OnDelayOutOfRangeAnsweredNoIsSavedAsEntered()
-        StartMain()
-        Dim SetUp As frmSetUp = OnUI(Function()
-                                         My.MyProject.Forms.frmMain.mnuRotatorSetUp.PerformClick()
-                                         Return My.MyProject.Forms.frmSetUp
-                                     End Function)
+        Dim SetUp As frmSetUp = OpenSetUp()
         OnUI(Sub()
                  SetUp.cbxBrake.Checked = True
                  SetUp.txtOnDelay.Text = "50"
@@ -171,7 +170,7 @@ Public Class SetUpTests
                               OffDelay = 400
                           End Sub)
         OnUI(Sub()
-                 My.MyProject.Forms.frmMain.mnuRotatorSetUp.PerformClick()
+                 Main.mnuRotatorSetUp.PerformClick()
                  Dim SetUp As frmSetUp = My.MyProject.Forms.frmSetUp
                  Assert.Equal("300", SetUp.txtOnDelay.Text)
                  SetUp.cbxBrake.Checked = False
@@ -199,14 +198,14 @@ Public Class AzimuthCursorTests
     Public Sub CursorPresetFollowsTheZeroPoint(Mode As String, Label As String, FromZero As Integer, Heading As Integer,
                                                Cursor As String, CursorPreset As String, RedLabel As String)
         StartMain(Change:=Sub() Heading_0V = Mode)
-        OnUI(Sub() My.MyProject.Forms.frmMain.mnuAzimuth.PerformClick())
+        OnUI(Sub() Main.mnuAzimuth.PerformClick())
         DegreesFrom0V = FromZero
         Azimuth = Heading
         EnableMoveLine = True
         Dim Display As frmAzimuth = OnUI(Function() My.MyProject.Forms.frmAzimuth)
         OnUI(Sub() CallProtected(Display.Controls(Label), "OnMouseHover", EventArgs.Empty))
 
-        Assert.Equal({Cursor, CursorPreset}, OnUI(Function() {My.MyProject.Forms.frmMain.txtCursor.Text, My.MyProject.Forms.frmMain.txtCursorPreset.Text}))
+        Assert.Equal({Cursor, CursorPreset}, OnUI(Function() {Main.txtCursor.Text, Main.txtCursorPreset.Text}))
         If RedLabel <> "" Then Assert.Equal(Color.Red, OnUI(Function() Display.Controls(RedLabel).ForeColor))
     End Sub
 End Class

@@ -5,12 +5,6 @@
 <Collection("UI")>
 Public Class SerialTests
 
-    Private Shared ReadOnly Property Main As frmMain
-        Get
-            Return My.MyProject.Forms.frmMain
-        End Get
-    End Property
-
     <Fact>
     Public Sub PortThatWillNotOpenIsNamedAndPresetsAreIgnored()
         Dim Texts As List(Of String) = StartMain()

@@ -18,10 +18,10 @@ Public Class StartTests
                       "Cannot find DX Button File. Loading default Settings!",
                       "Cannot find Relay Button File. Loading default Settings!",
                       "Cannot open serial port COM1!"}, Texts)
-        Assert.True(OnUI(Function() My.MyProject.Forms.frmMain.Visible))
-        Assert.Equal("VP8-S", OnUI(Function() My.MyProject.Forms.frmMain.btnDX6.Text))
-        Assert.Equal("175", OnUI(Function() My.MyProject.Forms.frmMain.txtDX6.Text))
-        Assert.Equal("DIP. 80m", OnUI(Function() My.MyProject.Forms.frmMain.btnSW2.Text))
+        Assert.True(OnUI(Function() Main.Visible))
+        Assert.Equal("VP8-S", OnUI(Function() Main.btnDX6.Text))
+        Assert.Equal("175", OnUI(Function() Main.txtDX6.Text))
+        Assert.Equal("DIP. 80m", OnUI(Function() Main.btnSW2.Text))
         Assert.Equal("COM1", Setting("RotatorINI.text", 1))
         Assert.Equal("South_O", Setting("RotatorINI.text", 34))
         Assert.Equal("KH6", Setting("DXButton.text", 5))
@@ -35,7 +35,6 @@ Public Class StartTests
                               MainTop = 90
                               FlagAzimuthShow = True
                           End Sub)
-        Dim Main As frmMain = OnUI(Function() My.MyProject.Forms.frmMain)
         Assert.Equal(New Point(120, 90), OnUI(Function() Main.Location))
         Assert.True(OnUI(Function() My.MyProject.Forms.frmAzimuth.Visible))
 
