@@ -18,13 +18,11 @@ Public Class frmMain
         Else
             lblLastHaed.Text = "COMPASS"
         End If
-        lblLastHeading.Text = LastPreSet
         MarkRelayButton()
 
         ' Timer1 runs only while the port is open, so presets are ignored without a controller.
         Try
             SerialPort1.PortName = ComPort
-            SerialPort1.BaudRate = 9600
             SerialPort1.Open()
             Timer1.Enabled = True
         Catch ex As Exception
