@@ -351,6 +351,9 @@ Public Class frmAzimuth
                 gph.DrawString(sCallSign, fCallSign, bCallsign, New PointF(nCallSignX, nCallSignY))
             Catch
                 Exit Sub
+            Finally
+                fCallSign.Dispose()
+                bCallsign.Dispose()
             End Try
         End If
     End Sub

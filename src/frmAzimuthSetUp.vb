@@ -29,6 +29,7 @@ Public Class frmAzimuthSetUp
 
     Private Sub btnImage_Click(sender As Object, e As EventArgs) _
     Handles btnImage.Click
+        Dim LastImagePath As String = PubVer.ImagePath
         OpenFileDialog1.Title = "Select a Flie"
         ' With FileName cleared, a cancelled dialog leaves ImagePath empty and no image is loaded.
         OpenFileDialog1.FileName = ""
@@ -44,9 +45,18 @@ Public Class frmAzimuthSetUp
         End If
 
         If PubVer.ImagePath <> "" Then
-            ' FromFile keeps the file open while the image is in use, and a file that is not a
-            ' valid image throws OutOfMemoryException.
-            frmAzimuth.objImageCircle.BackgroundImage = System.Drawing.Image.FromFile(PubVer.ImagePath)
+            ' FromFile keeps the file open while the image is in use, so the image it replaces is
+            ' disposed. A file that is not a valid image is reported; the shown image and its path stay.
+            Dim NewImage As System.Drawing.Image
+            Try
+                NewImage = System.Drawing.Image.FromFile(PubVer.ImagePath)
+            Catch ex As Exception
+                MsgBox("Could not load Image File for Azimuth Display!")
+                PubVer.ImagePath = LastImagePath
+                Exit Sub
+            End Try
+            If frmAzimuth.objImageCircle.BackgroundImage IsNot Nothing Then frmAzimuth.objImageCircle.BackgroundImage.Dispose()
+            frmAzimuth.objImageCircle.BackgroundImage = NewImage
             PubVer.WMASS_Map = False
             Call DXSData.WriteINIFile()
         End If

@@ -11,6 +11,7 @@ Public Class frmSetUp
     Dim TempOnDelay As Integer
     Dim TempOffDelay As Integer
     Dim TempScaleFactor As Single
+    Dim TempBrake As Boolean
 
     Dim NewSetUp As Boolean = False
     Dim Response
@@ -36,6 +37,7 @@ Public Class frmSetUp
         TempOnDelay = PubVer.OnDelay
         TempOffDelay = PubVer.OffDelay
         TempScaleFactor = PubVer.ScaleFactor
+        TempBrake = PubVer.Brake
 
         HScroll1.Minimum = 0
         HScroll1.Maximum = 1000
@@ -84,7 +86,7 @@ Public Class frmSetUp
 
     Private Sub HScroll1_Scroll_1(sender As Object, e As ScrollEventArgs) Handles HScroll1.Scroll
         ' This reverses the scaling, so 222 becomes "2.22". The factor is stored on every scroll,
-        ' before UPDATE is pressed.
+        ' before UPDATE is pressed; CANCEL puts the loaded factor back.
         lblCal.Text = HScroll1.Value / 100
         PubVer.ScaleFactor = lblCal.Text
     End Sub
@@ -241,6 +243,11 @@ Public Class frmSetUp
     End Sub
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
+        ' The slider and the brake box store their values at once, so the loaded ones are put back.
+        PubVer.ScaleFactor = TempScaleFactor
+        PubVer.Brake = TempBrake
+        PubVer.OnDelay = TempOnDelay
+        PubVer.OffDelay = TempOffDelay
         Me.Close()
     End Sub
 

@@ -71,5 +71,16 @@ Public Class EditorTests
              End Sub)
         Assert.False(ShowCall)
         Assert.Equal({"LAST HEAD.", "275"}, OnUI(Function() {Main.lblLastHaed.Text, Main.lblLastHeading.Text}))
+
+        ' A map file that is not an image is reported; the shown map and its path stay.
+        ImagePath = IO.Path.Combine(DirINI, "shown.jpg")
+        Dim NotAnImage As String = IO.Path.Combine(DirINI, "map.jpg")
+        IO.File.WriteAllText(NotAnImage, "not an image")
+        Dim Shown As Image = OnUI(Function() My.MyProject.Forms.frmAzimuth.objImageCircle.BackgroundImage)
+        Assert.Equal({"Could not load Image File for Azimuth Display!"},
+                     Answering(Sub() My.MyProject.Forms.frmAzimuthSetUp.btnImage.PerformClick(), FileName:=NotAnImage))
+        Assert.Same(Shown, OnUI(Function() My.MyProject.Forms.frmAzimuth.objImageCircle.BackgroundImage))
+        Assert.True(WMASS_Map)
+        Assert.Equal(IO.Path.Combine(DirINI, "shown.jpg"), ImagePath)
     End Sub
 End Class

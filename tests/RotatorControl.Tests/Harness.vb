@@ -65,19 +65,24 @@ Friend Module Harness
 
     ''' <summary>
     ''' Runs Work on the UI thread, answers each message box it shows with Reply and returns their
-    ''' texts.
+    ''' texts; a file dialog is answered by typing FileName and pressing its Open button.
     ''' </summary>
-    Function Answering(Work As Action, Optional Reply As DialogResult = DialogResult.OK) As List(Of String)
+    Function Answering(Work As Action, Optional Reply As DialogResult = DialogResult.OK, Optional FileName As String = Nothing) As List(Of String)
         EnsureStarted()
         Dim Texts As New List(Of String)
+        Dim Flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         Dim Pending As IAsyncResult = Marshal.BeginInvoke(Work)
         Do Until Pending.IsCompleted
             Threading.Thread.Sleep(50)
             OnUI(Sub()
                      For Each Box As Form In New List(Of Form)(Application.OpenForms.OfType(Of Form)())
                          If Box.GetType().Name = "MessageBoxForm" AndAlso Box.DialogResult = DialogResult.None Then
-                             Texts.Add(CStr(Box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box)))
+                             Texts.Add(CStr(Box.GetType().GetField("msgbox_text", Flags).GetValue(Box)))
                              Box.DialogResult = Reply
+                         ElseIf Box.GetType().Name = "DialogForm" AndAlso FileName IsNot Nothing AndAlso Box.DialogResult = DialogResult.None Then
+                             Dim Dialog As Object = Box.GetType().GetField("owner", Flags).GetValue(Box)
+                             DirectCast(GetType(FileDialog).GetField("fileNameComboBox", Flags).GetValue(Dialog), ComboBox).Text = FileName
+                             DirectCast(GetType(FileDialog).GetField("openSaveButton", Flags).GetValue(Dialog), Button).PerformClick()
                          End If
                      Next
                  End Sub)

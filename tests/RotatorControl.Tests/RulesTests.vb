@@ -163,7 +163,7 @@ Public Class SetUpTests
     End Sub
 
     <Fact>
-    Public Sub BrakeOffZeroesBothDelays()
+    Public Sub BrakeOffZeroesBothDelaysAndCancelPutsThemBack()
         StartMain(Change:=Sub()
                               Brake = True
                               OnDelay = 300
@@ -179,6 +179,18 @@ Public Class SetUpTests
              End Sub)
         Assert.Equal({0, 0}, {OnDelay, OffDelay})
         Assert.False(Brake)
+
+        ' CANCEL puts back the brake, its delays and a factor that the slider stored.
+        OnUI(Sub()
+                 Dim SetUp As frmSetUp = My.MyProject.Forms.frmSetUp
+                 SetUp.HScroll1.Value = 222
+                 CallProtected(SetUp.HScroll1, "OnScroll", New ScrollEventArgs(ScrollEventType.EndScroll, 222))
+                 Assert.Equal(2.22F, ScaleFactor)
+                 SetUp.btnCancel.PerformClick()
+             End Sub)
+        Assert.Equal({300, 400}, {OnDelay, OffDelay})
+        Assert.True(Brake)
+        Assert.Equal(1.95F, ScaleFactor)
     End Sub
 End Class
 
