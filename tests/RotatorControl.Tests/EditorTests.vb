@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 8, 9 and 10: the setup dialogs that frmMain opens, and what they show and save.
+''' The setup dialogs that frmMain opens, and what they show and save.
 ''' </summary>
 <Collection("UI")>
 Public Class EditorTests

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The jobs that talk to the controller, through a socat pty pair opened by the program's own
+''' Talking to the controller, through a socat pty pair opened by the program's own
 ''' SerialPort, with the test in the controller's place.
 ''' </summary>
 <Collection("UI")>

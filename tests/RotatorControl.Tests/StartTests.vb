@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 1 and 11: the program's start with its settings files, and the main window's place.
+''' The program's start with its settings files, and the main window's place.
 ''' </summary>
 <Collection("UI")>
 Public Class StartTests
