@@ -224,21 +224,21 @@ Module DXSData
 
         ' The bearings are kept as strings because they go straight into the text boxes and the
         ' file.
-        SP1 = CStr(50)
-        SP2 = CStr(280)
-        SP3 = CStr(335)
-        SP4 = CStr(178)
-        SP5 = CStr(283)
-        SP6 = CStr(175)
+        SP1 = "50"
+        SP2 = "280"
+        SP3 = "335"
+        SP4 = "178"
+        SP5 = "283"
+        SP6 = "175"
 
         ' The first five long-path values are the short-path bearing plus 180, wrapped at 360. For
         ' example, 280 + 180 = 460, and 460 - 360 = 100.
-        LP1 = CStr(230)
-        LP2 = CStr(100)
-        LP3 = CStr(155)
-        LP4 = CStr(358)
-        LP5 = CStr(103)
-        LP6 = CStr(337)
+        LP1 = "230"
+        LP2 = "100"
+        LP3 = "155"
+        LP4 = "358"
+        LP5 = "103"
+        LP6 = "337"
 
 
         frmMain.btnDX1.Text = DX1
