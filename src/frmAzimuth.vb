@@ -133,7 +133,6 @@ Public Class frmAzimuth
             objCursorLine.Y2 = Cy1 + Math.Sin(Alpha) * NeedleLength
             lblCursor.Text = FormatNumber(Angle, "0")
             CursorLineLength = Math.Sqrt(Math.Pow((Cy1 - LocalMousePosition.Y), 2) + Math.Pow((LocalMousePosition.X - Cx1), 2))
-            Dim Values As Integer
 
             Select Case Heading_0V
                 Case "North"
@@ -181,9 +180,8 @@ Public Class frmAzimuth
                         lbl270.ForeColor = Color.Red
                     End If
             End Select
-            ' Assigning to an Integer rounds the bearing to whole degrees for frmMain.
-            Values = Angle
-            frmMain.txtCursor.Text = Values
+            ' CInt rounds the bearing to whole degrees for frmMain.
+            frmMain.txtCursor.Text = CInt(Angle)
             frmMain.txtCursorPreset.Text = CursorPreSet
         Else
             Exit Sub
@@ -338,17 +336,12 @@ Public Class frmAzimuth
 
     Sub objImageCircle_Paint(sender As Object, e As PaintEventArgs) Handles objImageCircle.Paint
         ' Show the callsign in the Azimuth display
-        Dim gph As Graphics = e.Graphics
         If ShowCall Then
-            Dim brushCallsign As Color = Color.FromArgb(CallColor)
-            Dim sCallSign As String = Callsign
             Dim fCallSign As New Font(CallFont, CallSize, CallStyle)
-            Dim bCallsign As New SolidBrush(brushCallsign)
-            Dim nCallSignX As Single = Call_X
-            Dim nCallSignY As Single = Call_Y
+            Dim bCallsign As New SolidBrush(Color.FromArgb(CallColor))
             ' A drawing failure only skips the callsign; the rest of the painting goes on.
             Try
-                gph.DrawString(sCallSign, fCallSign, bCallsign, New PointF(nCallSignX, nCallSignY))
+                e.Graphics.DrawString(Callsign, fCallSign, bCallsign, New PointF(Call_X, Call_Y))
             Catch
                 Exit Sub
             Finally
