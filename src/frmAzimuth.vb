@@ -5,7 +5,7 @@ Public Class frmAzimuth
     Private CursorLineLength As Integer
     Private Const D_THETA As Double = 0.0174532925
     Private Theta As Single, Alpha As Single, NeedleLength As Single
-    Private Cx1 As Single, Cy1 As Single, A As Single, Angle As Single
+    Private Cx1 As Single, Cy1 As Single, PivotShift As Single, Angle As Single
     Dim GetHeading As Boolean
     Dim LocalMousePosition As Point
     Private Sub frmAzimuth_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -16,12 +16,12 @@ Public Class frmAzimuth
         objCursorLine.Visible = False
         FlagShowLine = False
         EnableMoveLine = False
-        A = 10
+        PivotShift = 10
         ' Five pixels short of the radius keeps the needle tip inside the circle border.
         NeedleLength = objImageCircle.Width / 2 - 5
-        ' The needle pivot and the image circle are both shifted left by A, so the pivot stays on
-        ' the circle's centre. Change both together or the needle goes off centre.
-        Needle.X1 = Me.Width / 2 - A
+        ' The needle pivot and the image circle are both shifted left by PivotShift, so the pivot
+        ' stays on the circle's centre. Change both together or the needle goes off centre.
+        Needle.X1 = Me.Width / 2 - PivotShift
         Needle.X2 = Me.Width / 2 + NeedleLength
         Needle.Y1 = objImageCircle.Height / 2 + objImageCircle.Top
         ' Cx1/Cy1 is the pivot that every angle calculation in this form measures from.
@@ -29,7 +29,7 @@ Public Class frmAzimuth
         Cy1 = Needle.Y1
         objCursorLine.X1 = Cx1
         objCursorLine.Y1 = Cy1
-        objImageCircle.Left = (Me.Width - objImageCircle.Width) / 2 - A
+        objImageCircle.Left = (Me.Width - objImageCircle.Width) / 2 - PivotShift
         ObjNeedleCenter.Top = Cy1 - ObjNeedleCenter.Width / 2
         ObjNeedleCenter.Left = Cx1 - ObjNeedleCenter.Width / 2
         If WMASS_Map = False Then
@@ -257,7 +257,7 @@ Public Class frmAzimuth
         End If
     End Sub
 
-    Private Sub lbl0_Mouseenter(sender As Object, e As EventArgs) Handles _
+    Private Sub lbl0_MouseHover(sender As Object, e As EventArgs) Handles _
         lbl0.MouseHover, lbl30.MouseHover, lbl60.MouseHover, lbl90.MouseHover, lbl120.MouseHover, lbl150.MouseHover, _
         lbl180.MouseHover, lbl210.MouseHover, lbl240.MouseHover, lbl270.MouseHover, lbl300.MouseHover, lbl330.MouseHover
         If Not Lock Then
