@@ -14,8 +14,6 @@ Public Class frmSetUp
     Dim TempBrake As Boolean
 
     Dim NewSetUp As Boolean = False
-    Dim Response
-    Dim Test As String
 
     Private Sub frmSetUp_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -64,7 +62,6 @@ Public Class frmSetUp
         rbtNorth_O.Checked = False
         rbtSouth.Checked = False
         rbtSouth_O.Checked = False
-        Test = PubVer.Heading_0V
 
         ' An unmatched value leaves all four buttons clear. UPDATE then keeps the previous
         ' Heading_0V.
