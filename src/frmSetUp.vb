@@ -88,14 +88,14 @@ Public Class frmSetUp
         PubVer.ScaleFactor = lblCal.Text
     End Sub
     Private Sub txtOffsetCW_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtOffsetCW.KeyPress
-        ' Enter (13) and Backspace (8) pass; other keys must pass IsNumeric.
-        If (Asc(e.KeyChar) <> 13) AndAlso (Asc(e.KeyChar) <> 8) AndAlso Not IsNumeric(e.KeyChar) Then
+        ' Enter and Backspace pass; other keys must pass IsNumeric.
+        If (e.KeyChar <> ControlChars.Cr) AndAlso (e.KeyChar <> ControlChars.Back) AndAlso Not IsNumeric(e.KeyChar) Then
             MessageBox.Show("Enter numbers only")
             e.Handled = True
         End If
     End Sub
     Private Sub txtOffsetCCW_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtOffsetCCW.KeyPress
-        If (Asc(e.KeyChar) <> 13) AndAlso (Asc(e.KeyChar) <> 8) AndAlso Not IsNumeric(e.KeyChar) Then
+        If (e.KeyChar <> ControlChars.Cr) AndAlso (e.KeyChar <> ControlChars.Back) AndAlso Not IsNumeric(e.KeyChar) Then
             MessageBox.Show("Enter numbers only")
             e.Handled = True
         End If
@@ -162,7 +162,7 @@ Public Class frmSetUp
         If PubVer.Brake = True Then
             If Val(txtOnDelay.Text) < 100 Or Val(txtOnDelay.Text) > 5000 Then
                 ' Answering No leaves the entry as it is and carries on saving it.
-                If MessageBox.Show("On-Delay must be between 100 and 5000 milliseconds! " & Chr(13) & Chr(10) &
+                If MessageBox.Show("On-Delay must be between 100 and 5000 milliseconds! " & vbCrLf &
                                    "Clear On-Delay Box ?", "Wrong Entry",
                                    MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                     txtOnDelay.Text = "0"
@@ -171,7 +171,7 @@ Public Class frmSetUp
             End If
 
             If Val(txtOffDelay.Text) < 100 Or Val(txtOffDelay.Text) > 5000 Then
-                If MessageBox.Show("OFF-Delay must be between 100 and 5000 milliseconds! " & Chr(13) & Chr(10) &
+                If MessageBox.Show("OFF-Delay must be between 100 and 5000 milliseconds! " & vbCrLf &
                                    "Clear Off-Delay Box ?", "Wrong Entry",
                                    MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                     txtOffDelay.Text = "0"
