@@ -74,7 +74,6 @@ Public Class PresetHaeding
         End Select
 
         frmMain.txtPresetBase0V.Text = PreSetOut
-        frmMain.txtPresetBase0V.Text = PreSetOut
 
         ' Converts degrees to rotator units and rounds to a whole number, e.g. 270 * 2.5 = 675.
         PreSetOut = FormatNumber(PreSetOut * ScaleFactor, "0")
