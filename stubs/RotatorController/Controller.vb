@@ -20,12 +20,12 @@ Module Controller
         Dim Received As String = ""
         Do
             If Port.BytesToRead > 0 Then Received &= Port.ReadExisting()
-            Dim EndOfCommand As Integer = Received.IndexOfAny({ChrW(13), ChrW(10)})
+            Dim EndOfCommand As Integer = Received.IndexOfAny({ControlChars.Cr, ControlChars.Lf})
             Do While EndOfCommand >= 0
                 Dim Command As String = Received.Substring(0, EndOfCommand).Trim()
                 Received = Received.Substring(EndOfCommand + 1)
                 If Command <> "" Then Execute(Command)
-                EndOfCommand = Received.IndexOfAny({ChrW(13), ChrW(10)})
+                EndOfCommand = Received.IndexOfAny({ControlChars.Cr, ControlChars.Lf})
             Loop
             ' Each report moves the rotator one step, a tenth of the run speed, toward the target.
             Dim StepSize As Integer = Math.Max(1, RunSpeed \ 10)
