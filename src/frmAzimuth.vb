@@ -2,17 +2,14 @@ Imports System.ComponentModel
 
 Public Class frmAzimuth
 
-    Private CursorLineLength As Integer
     Private Const D_THETA As Double = 0.0174532925
     Private Theta As Single, Alpha As Single, NeedleLength As Single
     Private Cx1 As Single, Cy1 As Single, PivotShift As Single, Angle As Single
-    Dim GetHeading As Boolean
     Dim LocalMousePosition As Point
     Private Sub frmAzimuth_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Left = AzimuthLeft
         Me.Top = AzimuthTop
         lblLastPos.Text = LastPreSet
-        GetHeading = False
         objCursorLine.Visible = False
         FlagShowLine = False
         EnableMoveLine = False
@@ -132,7 +129,6 @@ Public Class frmAzimuth
             objCursorLine.X2 = Cx1 + Math.Cos(Alpha) * NeedleLength
             objCursorLine.Y2 = Cy1 + Math.Sin(Alpha) * NeedleLength
             lblCursor.Text = FormatNumber(Angle, "0")
-            CursorLineLength = Math.Sqrt(Math.Pow((Cy1 - LocalMousePosition.Y), 2) + Math.Pow((LocalMousePosition.X - Cx1), 2))
 
             Select Case Heading_0V
                 Case "North"
