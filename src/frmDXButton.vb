@@ -53,13 +53,20 @@ Public Class frmDXButton
         PubVer.LP4 = txtLP4.Text
         PubVer.LP5 = txtLP5.Text
         PubVer.LP6 = txtLP6.Text
-        ' The labels are copied from PubVer, so PubVer must be updated first.
+        ' The labels and bearings are copied from PubVer, so PubVer must be updated first.
         frmMain.btnDX1.Text = PubVer.DX1
         frmMain.btnDX2.Text = PubVer.DX2
         frmMain.btnDX3.Text = PubVer.DX3
         frmMain.btnDX4.Text = PubVer.DX4
         frmMain.btnDX5.Text = PubVer.DX5
         frmMain.btnDX6.Text = PubVer.DX6
+
+        frmMain.txtDX1.Text = PubVer.SP1
+        frmMain.txtDX2.Text = PubVer.SP2
+        frmMain.txtDX3.Text = PubVer.SP3
+        frmMain.txtDX4.Text = PubVer.SP4
+        frmMain.txtDX5.Text = PubVer.SP5
+        frmMain.txtDX6.Text = PubVer.SP6
         DXSData.WriteDXButton()
     End Sub
 End Class

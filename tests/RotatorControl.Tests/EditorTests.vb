@@ -16,7 +16,7 @@ Public Class EditorTests
                  Editor.txtLP2.Text = "340"
                  Editor.Close()
              End Sub)
-        Assert.Equal("ZS", OnUI(Function() Main.btnDX2.Text))
+        Assert.Equal({"ZS", "160"}, OnUI(Function() {Main.btnDX2.Text, Main.txtDX2.Text}))
         Assert.Equal({"ZS", "160", "340"}, {Setting("DXButton.text", 2), Setting("DXButton.text", 8), Setting("DXButton.text", 14)})
     End Sub
 
