@@ -10,6 +10,8 @@ Public Class frmAzimuth
         Me.Left = AzimuthLeft
         Me.Top = AzimuthTop
         lblLastPos.Text = LastPreSet
+        ' Every opening counts, the setup's redraws too, so an open display is saved as shown.
+        FlagAzimuthShow = True
         objCursorLine.Visible = False
         FlagShowLine = False
         EnableMoveLine = False

@@ -60,8 +60,8 @@ Public Class EditorTests
         Assert.Equal("COMPASS", OnUI(Function() Main.lblLastHaed.Text))
 
         OnUI(Sub() My.MyProject.Forms.frmAzimuthSetUp.Close())
-        Assert.Equal({"False", "120", "100", "DL1ABC", "True"},
-                     {15, 16, 17, 18, 23}.Select(Function(Line) Setting("RotatorINI.text", Line)))
+        Assert.Equal({"True", "False", "120", "100", "DL1ABC", "True"},
+                     {10, 15, 16, 17, 18, 23}.Select(Function(Line) Setting("RotatorINI.text", Line)))
 
         LastPreSet = "275"
         OnUI(Sub()
