@@ -120,7 +120,6 @@ Public Class frmMain
     End Sub
 
     Private Sub mnuAzimuth_Click(sender As Object, e As EventArgs) Handles mnuAzimuth.Click
-        FlagAzimuthShow = True
         frmAzimuth.Show()
     End Sub
 
